@@ -1,0 +1,4 @@
+Partial Class Multi41
+    Inherits System.Windows.Forms.Form
+
+End Class
