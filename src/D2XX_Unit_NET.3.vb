@@ -1,39 +1,8 @@
 Partial Public Module D2XX_Unit_NET
 
-    Public Primärstrom, Strom_L1, Strom_L2, Strom_L3, _
-    Primärspg, Spannung_L1, Spannung_L2, Spannung_L3, _
-    Anfang_P, Ende_P, Anfang_Q, Ende_Q, _
-    Anfang_S, Ende_S As UInt16
+    Public Primärstrom As UInt16
 
-    Public Datei_Kennung, _
-    G1_G2_Modus, G1_Wert, G2_Wert, _
-    G1_Wert_4, G2_Wert_4, _
-    Eing_Strom_Einheit_I, _
-    Primärstrom_L, Primärstrom_H, _
-    Strom_L1_L, Strom_L1_H, _
-    Strom_L2_L, Strom_L2_H, _
-    Strom_L3_L, Strom_L3_H, _
-    Eing_Spg_Messung, _
-    Primärspg_L, Primärspg_H, _
-    Spannung_L1_L, Spannung_L1_H, _
-    Spannung_L2_L, Spannung_L2_H, _
-    Spannung_L3_L, Spannung_L3_H, _
-    Frequenz_A, Frequenz_E, _
-    Einheit_PQS, _
-    Beginn_P_L, Beginn_P_H, Endwert_P_L, Endwert_P_H, _
-    Beginn_Q_L, Beginn_Q_H, Endwert_Q_L, Endwert_Q_H, _
-    Beginn_S_L, Beginn_S_H, Endwert_S_L, Endwert_S_H, _
-    Cos_Anf, Cos_Ende As Byte
-
-    Public Ausgang1_1, Ausgang2_2, Ausgang3_3, Ausgang4_4, _
-    Ausgang8_Anf_4, Ausgang8_Ende_4, Ausgang9_Anf_4, Ausgang9_Ende_4, _
-    Ausgang10_Anf_4, Ausgang10_Ende_4, Ausgang11_Anf_4, Ausgang11_Ende_4, _
-    Ausgang8_11_Eins_Zwei_4, _
-    Ausgang1, Ausgang2, Ausgang3, _
-    Ausgang4, Ausgang5, Ausgang6, Ausgang7, _
-    Ausgang8_Anf, Ausgang8_Ende, Ausgang9_Anf, Ausgang9_Ende, _
-    Ausgang10_Anf, Ausgang10_Ende, Ausgang11_Anf, Ausgang11_Ende, _
-    Ausgang8_11_Eins_Zwei As Byte
+    Public Datei_Kennung As Byte
 
 
     'Da es nur einen Verwendungszweck für jedes Feld gibt, können alle Variable als Saveables 

@@ -778,5 +778,232 @@ Partial Public Module D2XX_Unit_NET
         '_________________________________________________________________________________
     End Sub
 
+    ''' <summary>
+    ''' The inverse of Datei_Lesen_4: takes every value that Datei_Lesen_4 shows in the Multi41 window
+    ''' and stores it in Konfig_Daten at the index Datei_Lesen_4 reads it from. The other indices keep
+    ''' what the last read left there.
+    ''' </summary>
+    Public Sub Datei_Schreiben_4()
+
+        '----- Netzart, Eingangsspannung und L-N / L-L -----
+
+        Eing_Spg_Messung = Multi41.ComboBox_Netzart_Auswahl.SelectedIndex
+        Eing_Spg_Messung = Eing_Spg_Messung + (Multi41.ComboBox_Eingangsspg.SelectedIndex * 4)
+        If Multi41.RadioButton_L_N.Checked = True Then
+            Eing_Spg_Messung = Eing_Spg_Messung + 16
+        End If
+
+        '----- G1 und G2 (wie Datei_Schreiben) -----
+
+        G1_G2_Modus = Multi41.ComboBox_G1.SelectedIndex
+        G1_G2_Modus = G1_G2_Modus + (Multi41.ComboBox_G2.SelectedIndex * 16)
+
+        If Multi41.ComboBox_G1.SelectedIndex > 0 Then
+            G1_Wert = Multi41.NumericUpDown_G1.Value
+            G1_Wert = G1_Wert + (Multi41.ComboBox_G1Min.SelectedIndex * 128)
+        Else
+            Einzelbyte(Multi41.NumericUpDown_KWH.Value, G1_Wert, G1_Wert_4)
+        End If
+        If Multi41.ComboBox_G2.SelectedIndex > 0 Then
+            G2_Wert = Multi41.NumericUpDown_G2.Value
+            G2_Wert = G2_Wert + (Multi41.ComboBox_G2Min.SelectedIndex * 128)
+        Else
+            Einzelbyte(Multi41.NumericUpDown_KVARH.Value, G2_Wert, G2_Wert_4)
+        End If
+
+        '----- Strommessung -----
+
+        Eing_Strom_Einheit_I = Multi41.ComboBox_Eingangsstrom.SelectedIndex
+        Eing_Strom_Einheit_I = (Multi41.ComboBox_StromL1.SelectedIndex * 4) + Eing_Strom_Einheit_I
+        Eing_Strom_Einheit_I = (Multi41.ComboBox_StromL2.SelectedIndex * 8) + Eing_Strom_Einheit_I
+        Eing_Strom_Einheit_I = (Multi41.ComboBox_StromL3.SelectedIndex * 16) + Eing_Strom_Einheit_I
+
+        Primärstrom = Multi41.NumericUpDown_Primärstrom.Value
+        Einzelbyte(Primärstrom, Primärstrom_L, Primärstrom_H)
+        Strom_L1 = Multi41.NumericUpDown_StromL1.Value
+        Einzelbyte(Strom_L1, Strom_L1_L, Strom_L1_H)
+        Strom_L2 = Multi41.NumericUpDown_StromL2.Value
+        Einzelbyte(Strom_L2, Strom_L2_L, Strom_L2_H)
+        Strom_L3 = Multi41.NumericUpDown_StromL3.Value
+        Einzelbyte(Strom_L3, Strom_L3_L, Strom_L3_H)
+
+        '----- Spannungsmessung -----
+
+        Primärspg = Multi41.NumericUpDown_Primärspg.Value
+        Einzelbyte(Primärspg, Primärspg_L, Primärspg_H)
+        Spannung_L1 = Multi41.NumericUpDown_SpgL1.Value
+        Einzelbyte(Spannung_L1, Spannung_L1_L, Spannung_L1_H)
+        Spannung_L2 = Multi41.NumericUpDown_SpgL2.Value
+        Einzelbyte(Spannung_L2, Spannung_L2_L, Spannung_L2_H)
+        Spannung_L3 = Multi41.NumericUpDown_SpgL3.Value
+        Einzelbyte(Spannung_L3, Spannung_L3_L, Spannung_L3_H)
+
+        '----- Frequenz -----
+
+        Frequenz_A = Multi41.NumericUpDown_AnFreq.Value
+        Frequenz_E = Multi41.NumericUpDown_EndFreq.Value
+
+        '----- PQS und cos phi, Anfang als Betrag -----
+
+        Einheit_PQS = Multi41.ComboBox_EinhW.SelectedIndex
+        Einheit_PQS = (Multi41.ComboBox_EinhVAR.SelectedIndex * 4) + Einheit_PQS
+        Einheit_PQS = (Multi41.ComboBox_EinhVA.SelectedIndex * 16) + Einheit_PQS
+
+        Anfang_P = Multi41.NumericUpDown_AnWatt.Value * -1
+        Einzelbyte(Anfang_P, Beginn_P_L, Beginn_P_H)
+        Ende_P = Multi41.NumericUpDown_EndWatt.Value
+        Einzelbyte(Ende_P, Endwert_P_L, Endwert_P_H)
+        Anfang_Q = Multi41.NumericUpDown_AnVAR.Value * -1
+        Einzelbyte(Anfang_Q, Beginn_Q_L, Beginn_Q_H)
+        Ende_Q = Multi41.NumericUpDown_EndVAR.Value
+        Einzelbyte(Ende_Q, Endwert_Q_L, Endwert_Q_H)
+        Anfang_S = Multi41.NumericUpDown_AnVA.Value * -1
+        Einzelbyte(Anfang_S, Beginn_S_L, Beginn_S_H)
+        Ende_S = Multi41.NumericUpDown_EndVA.Value
+        Einzelbyte(Ende_S, Endwert_S_L, Endwert_S_H)
+
+        Cos_Anf = Multi41.NumericUpDown_AnCos.Value * 100
+        Cos_Ende = Multi41.NumericUpDown_EndCos.Value * 100
+
+        ' As in Datei_Lesen_4, the outputs are taken only for Gerätetyp 2.
+        If Gerätetyp = 2 Then
+
+            '----- Ausgänge 1-4: Messgröße und unipolar (eins) / bipolar (zwei) -----
+
+            Ausgang8_11_Eins_Zwei_4 = 0
+            Aus1 = Multi41.ComboBox_Aus1.Text
+            Ausgang_Zuweisen(Aus1, Multi41.RadioButton_A8_eins.Checked, Ausgang1_1)
+            Aus2 = Multi41.ComboBox_Aus2.Text
+            Ausgang_Zuweisen(Aus2, Multi41.RadioButton_A9_eins.Checked, Ausgang2_2)
+            Aus3 = Multi41.ComboBox_Aus3.Text
+            Ausgang_Zuweisen(Aus3, Multi41.RadioButton_A10_eins.Checked, Ausgang3_3)
+            Aus4 = Multi41.ComboBox_Aus4.Text
+            Ausgang_Zuweisen(Aus4, Multi41.RadioButton_A11_eins.Checked, Ausgang4_4)
+
+            ' A bipolar start is shown negated and stored as its magnitude.
+            If Multi41.RadioButton_A8_zwei.Checked Then
+                Ausgang8_Anf_4 = Multi41.NumericUpDown_AnMAA8.Value * -1
+            Else
+                Ausgang8_Anf_4 = Multi41.NumericUpDown_AnMAA8.Value
+            End If
+            Ausgang8_Ende_4 = Multi41.NumericUpDown_EndMAA8.Value
+            If Multi41.RadioButton_A9_zwei.Checked Then
+                Ausgang9_Anf_4 = Multi41.NumericUpDown_AnMAA9.Value * -1
+            Else
+                Ausgang9_Anf_4 = Multi41.NumericUpDown_AnMAA9.Value
+            End If
+            Ausgang9_Ende_4 = Multi41.NumericUpDown_EndMAA9.Value
+            If Multi41.RadioButton_A10_zwei.Checked Then
+                Ausgang10_Anf_4 = Multi41.NumericUpDown_AnMAA10.Value * -1
+            Else
+                Ausgang10_Anf_4 = Multi41.NumericUpDown_AnMAA10.Value
+            End If
+            Ausgang10_Ende_4 = Multi41.NumericUpDown_EndMAA10.Value
+            If Multi41.RadioButton_A11_zwei.Checked Then
+                Ausgang11_Anf_4 = Multi41.NumericUpDown_AnMAA11.Value * -1
+            Else
+                Ausgang11_Anf_4 = Multi41.NumericUpDown_AnMAA11.Value
+            End If
+            Ausgang11_Ende_4 = Multi41.NumericUpDown_EndMAA11.Value
+
+        End If
+
+        '----- Konfiguriationsdaten transferieren -----
+
+        Konfig_Daten(130) = Ausgang1_1
+        Konfig_Daten(131) = Ausgang2_2
+        Konfig_Daten(132) = Ausgang3_3
+        Konfig_Daten(133) = Ausgang4_4
+        Konfig_Daten(139) = G1_Wert_4
+        Konfig_Daten(140) = G2_Wert_4
+        Konfig_Daten(141) = Ausgang8_Anf_4
+        Konfig_Daten(142) = Ausgang8_Ende_4
+        Konfig_Daten(143) = Ausgang9_Anf_4
+        Konfig_Daten(144) = Ausgang9_Ende_4
+        Konfig_Daten(145) = Ausgang10_Anf_4
+        Konfig_Daten(146) = Ausgang10_Ende_4
+        Konfig_Daten(147) = Ausgang11_Anf_4
+        Konfig_Daten(148) = Ausgang11_Ende_4
+        Konfig_Daten(149) = Ausgang8_11_Eins_Zwei_4
+        Konfig_Daten(150) = G1_G2_Modus
+        Konfig_Daten(151) = Eing_Strom_Einheit_I
+        Konfig_Daten(152) = Primärstrom_L
+        Konfig_Daten(153) = Primärstrom_H
+        Konfig_Daten(154) = Strom_L1_L
+        Konfig_Daten(155) = Strom_L1_H
+        Konfig_Daten(156) = Strom_L2_L
+        Konfig_Daten(157) = Strom_L2_H
+        Konfig_Daten(158) = Strom_L3_L
+        Konfig_Daten(159) = Strom_L3_H
+        Konfig_Daten(163) = Eing_Spg_Messung
+        Konfig_Daten(164) = Primärspg_L
+        Konfig_Daten(165) = Primärspg_H
+        Konfig_Daten(166) = Spannung_L1_L
+        Konfig_Daten(167) = Spannung_L1_H
+        Konfig_Daten(168) = Spannung_L2_L
+        Konfig_Daten(169) = Spannung_L2_H
+        Konfig_Daten(170) = Spannung_L3_L
+        Konfig_Daten(171) = Spannung_L3_H
+        Konfig_Daten(175) = Frequenz_A
+        Konfig_Daten(176) = Frequenz_E
+        Konfig_Daten(178) = Einheit_PQS
+        Konfig_Daten(179) = Beginn_P_L
+        Konfig_Daten(180) = Beginn_P_H
+        Konfig_Daten(181) = Endwert_P_L
+        Konfig_Daten(182) = Endwert_P_H
+        Konfig_Daten(183) = Beginn_Q_L
+        Konfig_Daten(184) = Beginn_Q_H
+        Konfig_Daten(185) = Endwert_Q_L
+        Konfig_Daten(186) = Endwert_Q_H
+        Konfig_Daten(187) = Beginn_S_L
+        Konfig_Daten(188) = Beginn_S_H
+        Konfig_Daten(189) = Endwert_S_L
+        Konfig_Daten(190) = Endwert_S_H
+        Konfig_Daten(191) = Cos_Anf
+        Konfig_Daten(192) = Cos_Ende
+        Konfig_Daten(202) = G1_Wert
+        Konfig_Daten(203) = G2_Wert
+
+    End Sub
+
+    ''' <summary>
+    ''' The code table of Datei_Lesen_4 backwards: the quantity Aus of one output gives its code in
+    ''' Ausgang. A power or the power factor also sets the bit that Datei_Lesen_4 tests for it in
+    ''' Ausgang8_11_Eins_Zwei_4 when the output is unipolar (Eins). A text not in the table leaves
+    ''' the code as it was.
+    ''' </summary>
+    Sub Ausgang_Zuweisen(ByVal Aus As String, ByVal Eins As Boolean, ByRef Ausgang As Byte)
+        Dim Bit As Byte = 0
+        Select Case Aus
+            Case StromL1
+                Ausgang = 10
+            Case StromL2
+                Ausgang = 12
+            Case StromL3
+                Ausgang = 8
+            Case SpannungL1
+                Ausgang = 18
+            Case SpannungL2
+                Ausgang = 20
+            Case SpannungL3
+                Ausgang = 16
+            Case Frequenz1
+                Ausgang = 14
+            Case Wirkleistung1
+                Ausgang = 2
+                Bit = 1
+            Case Blindleistung
+                Ausgang = 4
+                Bit = 2
+            Case Scheinleistung
+                Ausgang = 0
+                Bit = 4
+            Case Leistungsfaktor
+                Ausgang = 6
+                Bit = 8
+        End Select
+        If Eins Then Ausgang8_11_Eins_Zwei_4 = Ausgang8_11_Eins_Zwei_4 Or Bit
+    End Sub
+
 #End Region
 End Module

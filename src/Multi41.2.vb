@@ -576,4 +576,73 @@ Partial Public Class Multi41
 
     End Sub
 
+    Private Sub KonfigSendenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KonfigSendenToolStripMenuItem.Click
+        Konfig_Senden(ProgressBar1)
+    End Sub
+
+    Private Sub KonfigurationAuslesenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KonfigurationAuslesenToolStripMenuItem.Click, ButtonKonfig_Lesen.Click
+        Konfig_Lesen(ProgressBar1, TextBox_Seriennr, TextBox_LetzteKal, TextBox_NächstKal)
+    End Sub
+
+    Private Sub ButtonKonfig_Senden_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonKonfig_Senden.Click
+        Form2.Show()
+    End Sub
+
+    Private Sub ComboBox_G1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_G1.SelectedIndexChanged
+        G_Auswahl(ComboBox_G1, Label155, NumericUpDown_KWH, NumericUpDown_G1, Label167, ComboBox_G1Min, "kWh")
+    End Sub
+
+    Private Sub ComboBox_G2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_G2.SelectedIndexChanged
+        G_Auswahl(ComboBox_G2, Label158, NumericUpDown_KVARH, NumericUpDown_G2, Label168, ComboBox_G2Min, "kvarh")
+    End Sub
+
+    Private Sub ComboBox_Eingangsspg_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_Eingangsspg.SelectedIndexChanged
+        ' Indices 1 to 3 measure through a voltage transformer.
+        Wandler_Auswahl(ComboBox_Eingangsspg.SelectedIndex > 0, NumericUpDown_Primärspg, Label55)
+    End Sub
+
+    Private Sub NumericUpDown_Primärspg_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_Primärspg.ValueChanged
+        Primärwert_Übernehmen(ComboBox_Eingangsspg.SelectedIndex > 0, NumericUpDown_Primärspg, NumericUpDown_SpgL1, NumericUpDown_SpgL2, NumericUpDown_SpgL3)
+    End Sub
+
+    ''' <summary>
+    ''' The frequency range spans at least 10 Hz (label on the frequency tab), so the end value
+    ''' stays 10 Hz above the start, as the A9..A11 start handlers keep their end values above it.
+    ''' </summary>
+    Private Sub NumericUpDown_AnFreq_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_AnFreq.ValueChanged
+        NumericUpDown_EndFreq.Minimum = NumericUpDown_AnFreq.Value + 10
+    End Sub
+
+    ''' <summary>
+    ''' A unipolar start is 0 to 4 mA, a bipolar one -20 to 0 mA (Datei_Lesen_4 shows it negated and
+    ''' Datei_Schreiben_4 stores its magnitude in a Byte). A start outside the new range moves to its
+    ''' nearest limit, and the start handler then sets the end's minimum for the new choice.
+    ''' </summary>
+    Private Sub RadioButton_A9_A11_eins_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_A9_eins.CheckedChanged, RadioButton_A10_eins.CheckedChanged, RadioButton_A11_eins.CheckedChanged
+        Dim NumericUpDown_AnMAA As NumericUpDown = NumericUpDown_AnMAA9
+        If sender Is RadioButton_A10_eins Then NumericUpDown_AnMAA = NumericUpDown_AnMAA10
+        If sender Is RadioButton_A11_eins Then NumericUpDown_AnMAA = NumericUpDown_AnMAA11
+        If CType(sender, RadioButton).Checked = True Then
+            NumericUpDown_AnMAA.Minimum = 0
+            NumericUpDown_AnMAA.Maximum = 4
+        Else
+            NumericUpDown_AnMAA.Minimum = -20
+            NumericUpDown_AnMAA.Maximum = 0
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The unit of the L1 or L2 current range: the range keeps its current, so mA is the A value
+    ''' times 1000 (Datei_Schreiben divides an mA range by 1000), within the control's limits.
+    ''' </summary>
+    Private Sub ComboBox_StromL1_L2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_StromL1.SelectedIndexChanged, ComboBox_StromL2.SelectedIndexChanged
+        Dim NumericUpDown_Strom As NumericUpDown = NumericUpDown_StromL1
+        If sender Is ComboBox_StromL2 Then NumericUpDown_Strom = NumericUpDown_StromL2
+        If CType(sender, ComboBox).SelectedIndex = 1 Then
+            NumericUpDown_Strom.Value = Math.Min(NumericUpDown_Strom.Value * 1000, NumericUpDown_Strom.Maximum)
+        Else
+            NumericUpDown_Strom.Value = Math.Max(Math.Round(NumericUpDown_Strom.Value / 1000), NumericUpDown_Strom.Minimum)
+        End If
+    End Sub
+
 End Class

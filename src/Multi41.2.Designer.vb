@@ -1,4 +1,0 @@
-Partial Class Multi41
-    Inherits System.Windows.Forms.Form
-
-End Class
