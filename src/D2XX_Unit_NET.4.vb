@@ -736,38 +736,39 @@ Partial Public Module D2XX_Unit_NET
 
         ' Gewählten Wert in ComboBox_Aus1 eintragen und nach unten durchsuchen
 
-        Multi41.ComboBox_Aus1.SelectedItem = Aus1
-        ' The selection is set first, then the other three outputs' choices are removed, so each
-        ' quantity appears under only one output. Removing an entry that is not in the list
-        ' changes nothing. If two outputs hold the same quantity, the selected entry itself is
-        ' removed.
+        ' The other three outputs' choices are removed first, so each quantity appears under only
+        ' one output, and the selection is set after: under Mono an editable list whose earlier
+        ' entries are removed after the selection shows the text of another entry. Removing an
+        ' entry that is not in the list changes nothing. If two outputs hold the same quantity,
+        ' the entry is gone and nothing is selected.
         Multi41.ComboBox_Aus1.Items.Remove(Aus2)
         Multi41.ComboBox_Aus1.Items.Remove(Aus4)
         Multi41.ComboBox_Aus1.Items.Remove(Aus3)
+        Multi41.ComboBox_Aus1.SelectedItem = Aus1
 
         ' Gewählten Wert in ComboBox_Aus2 eintragen und nach unten durchsuchen
 
-        Multi41.ComboBox_Aus2.SelectedItem = Aus2
         ' Removes the quantities chosen for outputs 1, 3 and 4 from output 2's list.
         Multi41.ComboBox_Aus2.Items.Remove(Aus4)
         Multi41.ComboBox_Aus2.Items.Remove(Aus1)
         Multi41.ComboBox_Aus2.Items.Remove(Aus3)
+        Multi41.ComboBox_Aus2.SelectedItem = Aus2
 
         ' Gewählten Wert in ComboBox_Aus3 eintragen und nach unten durchsuchen
 
-        Multi41.ComboBox_Aus3.SelectedItem = Aus3
         ' Removes the quantities chosen for outputs 1, 2 and 4 from output 3's list.
         Multi41.ComboBox_Aus3.Items.Remove(Aus2)
         Multi41.ComboBox_Aus3.Items.Remove(Aus1)
         Multi41.ComboBox_Aus3.Items.Remove(Aus4)
+        Multi41.ComboBox_Aus3.SelectedItem = Aus3
 
         ' Gewählten Wert in ComboBox_Aus4 eintragen und nach unten durchsuchen
 
-        Multi41.ComboBox_Aus4.SelectedItem = Aus4
         ' Removes the quantities chosen for outputs 1, 2 and 3 from output 4's list.
         Multi41.ComboBox_Aus4.Items.Remove(Aus2)
         Multi41.ComboBox_Aus4.Items.Remove(Aus1)
         Multi41.ComboBox_Aus4.Items.Remove(Aus3)
+        Multi41.ComboBox_Aus4.SelectedItem = Aus4
 
         ' Ends the four BeginUpdate calls only after all removals, so each list repaints once.
         Multi41.ComboBox_Aus1.EndUpdate()
@@ -871,13 +872,13 @@ Partial Public Module D2XX_Unit_NET
             '----- Ausgänge 1-4: Messgröße und unipolar (eins) / bipolar (zwei) -----
 
             Ausgang8_11_Eins_Zwei_4 = 0
-            Aus1 = Multi41.ComboBox_Aus1.Text
+            Aus1 = Multi41.ComboBox_Aus1.SelectedItem
             Ausgang_Zuweisen(Aus1, Multi41.RadioButton_A8_eins.Checked, Ausgang1_1)
-            Aus2 = Multi41.ComboBox_Aus2.Text
+            Aus2 = Multi41.ComboBox_Aus2.SelectedItem
             Ausgang_Zuweisen(Aus2, Multi41.RadioButton_A9_eins.Checked, Ausgang2_2)
-            Aus3 = Multi41.ComboBox_Aus3.Text
+            Aus3 = Multi41.ComboBox_Aus3.SelectedItem
             Ausgang_Zuweisen(Aus3, Multi41.RadioButton_A10_eins.Checked, Ausgang3_3)
-            Aus4 = Multi41.ComboBox_Aus4.Text
+            Aus4 = Multi41.ComboBox_Aus4.SelectedItem
             Ausgang_Zuweisen(Aus4, Multi41.RadioButton_A11_eins.Checked, Ausgang4_4)
 
             ' A bipolar start is shown negated and stored as its magnitude.
