@@ -83,6 +83,21 @@ Public Class GerätTests
     End Sub
 
     <Fact>
+    Public Sub Seriennummern_0001_bis_0003_bekommen_die_Standard_Ausgangszuweisung()
+        Using New Gerät(Seriennr:="00030119")
+            Gelesenes_Form1()
+            ' A block with outputs 1 and 2 both 0.
+            Ausgang1_1 = 0
+            Ausgang2_2 = 0
+            Assert.Empty(Meldungen_Von(AddressOf Multi_E_E4_E11_3_0.My.MyProject.Forms.Form1.KonfigSendenToolStripMenuItem.PerformClick))
+            Dim Fenster As Form1 = Gelesenes_Form1()
+            Assert.Equal("0003", Fenster.TextBox_Seriennr.Text)
+            Assert.Equal("01.2021", Fenster.TextBox_NächstKal.Text)
+            Assert.Equal({10, 18, 2, 6, 9}, {Ausgang1_1, Ausgang2_2, Ausgang3_3, Ausgang4_4, Ausgang8_11_Eins_Zwei_4})
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Eingabefehler_wird_gemeldet_und_nicht_gesendet()
         Dim Gerät As New Gerät()
         Using Gerät

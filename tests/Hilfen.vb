@@ -75,8 +75,8 @@ Module Hilfen
 
         Private ReadOnly Prozess As Process
 
-        Sub New(Optional ByVal Offset As Integer = 0)
-            Dim Start As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DeviceStub.exe") & """ 12340524 " & Offset)
+        Sub New(Optional ByVal Offset As Integer = 0, Optional ByVal Seriennr As String = "12340524")
+            Dim Start As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DeviceStub.exe") & """ " & Seriennr & " " & Offset)
             Start.UseShellExecute = False
             Start.RedirectStandardOutput = True
             Prozess = Process.Start(Start)
