@@ -229,79 +229,7 @@ Partial Public Module D2XX_Unit_NET
 
         '----- Konfiguriationsdaten transferieren -----
 
-        Konfig_Daten(130) = Ausgang1_1
-        ' The raw settings from index 130 on are written before the Datei_Kennung test below, so
-        ' they are refreshed on every call.
-        Konfig_Daten(131) = Ausgang2_2
-        Konfig_Daten(132) = Ausgang3_3
-        Konfig_Daten(133) = Ausgang4_4
-        Konfig_Daten(141) = Ausgang8_Anf_4
-        Konfig_Daten(142) = Ausgang8_Ende_4
-        Konfig_Daten(143) = Ausgang9_Anf_4
-        Konfig_Daten(144) = Ausgang9_Ende_4
-        Konfig_Daten(145) = Ausgang10_Anf_4
-        Konfig_Daten(146) = Ausgang10_Ende_4
-        Konfig_Daten(147) = Ausgang11_Anf_4
-        Konfig_Daten(148) = Ausgang11_Ende_4
-        Konfig_Daten(149) = Ausgang8_11_Eins_Zwei_4
-        Konfig_Daten(150) = G1_G2_Modus
-        Konfig_Daten(151) = Eing_Strom_Einheit_I
-        Konfig_Daten(152) = Primärstrom_L
-        Konfig_Daten(153) = Primärstrom_H
-        Konfig_Daten(154) = Strom_L1_L
-        Konfig_Daten(155) = Strom_L1_H
-        Konfig_Daten(156) = Strom_L2_L
-        Konfig_Daten(157) = Strom_L2_H
-        Konfig_Daten(158) = Strom_L3_L
-        Konfig_Daten(159) = Strom_L3_H
-        Konfig_Daten(160) = Ausgang1
-        Konfig_Daten(161) = Ausgang2
-        Konfig_Daten(162) = Ausgang3
-        Konfig_Daten(163) = Eing_Spg_Messung
-        Konfig_Daten(164) = Primärspg_L
-        Konfig_Daten(165) = Primärspg_H
-        Konfig_Daten(166) = Spannung_L1_L
-        Konfig_Daten(167) = Spannung_L1_H
-        Konfig_Daten(168) = Spannung_L2_L
-        Konfig_Daten(169) = Spannung_L2_H
-        Konfig_Daten(170) = Spannung_L3_L
-        Konfig_Daten(171) = Spannung_L3_H
-        Konfig_Daten(172) = Ausgang4
-        Konfig_Daten(173) = Ausgang5
-        Konfig_Daten(174) = Ausgang6
-        Konfig_Daten(175) = Frequenz_A
-        Konfig_Daten(176) = Frequenz_E
-        Konfig_Daten(177) = Ausgang7
-        Konfig_Daten(178) = Einheit_PQS
-        Konfig_Daten(179) = Beginn_P_L
-        Konfig_Daten(180) = Beginn_P_H
-        Konfig_Daten(181) = Endwert_P_L
-        Konfig_Daten(182) = Endwert_P_H
-        Konfig_Daten(183) = Beginn_Q_L
-        Konfig_Daten(184) = Beginn_Q_H
-        Konfig_Daten(185) = Endwert_Q_L
-        Konfig_Daten(186) = Endwert_Q_H
-        Konfig_Daten(187) = Beginn_S_L
-        Konfig_Daten(188) = Beginn_S_H
-        Konfig_Daten(189) = Endwert_S_L
-        Konfig_Daten(190) = Endwert_S_H
-        Konfig_Daten(191) = Cos_Anf
-        Konfig_Daten(192) = Cos_Ende
-        Konfig_Daten(193) = Ausgang8_Anf
-        Konfig_Daten(194) = Ausgang8_Ende
-        Konfig_Daten(195) = Ausgang9_Anf
-        Konfig_Daten(196) = Ausgang9_Ende
-        Konfig_Daten(197) = Ausgang10_Anf
-        Konfig_Daten(198) = Ausgang10_Ende
-        Konfig_Daten(199) = Ausgang11_Anf
-        Konfig_Daten(200) = Ausgang11_Ende
-        Konfig_Daten(201) = Ausgang8_11_Eins_Zwei
-        Konfig_Daten(202) = G1_Wert
-        Konfig_Daten(203) = G2_Wert
-        ' Indices 139 and 140 are written last and hold the second parts of the KWH and KVARH
-        ' splits.
-        Konfig_Daten(139) = G1_Wert_4
-        Konfig_Daten(140) = G2_Wert_4
+        Konfig_Daten_Übertragen()
 
 
         '**************************************************************************************************************************
@@ -2209,6 +2137,88 @@ Partial Public Module D2XX_Unit_NET
         Konfig_Daten(127) = KW_Count_B1
         Konfig_Daten(128) = KW_Count_B2
         Konfig_Daten(129) = KW_Count_B3
+
+    End Sub
+
+    '**************************************************************************************************************************
+    '*** Die Einstellungen (ab Index 130) in Konfig_Daten übertragen; auch von Datei_Schreiben_4 gebraucht                  ***
+    '**************************************************************************************************************************
+
+    Sub Konfig_Daten_Übertragen()
+
+        Konfig_Daten(130) = Ausgang1_1
+        ' The raw settings from index 130 on are written before the Datei_Kennung test below, so
+        ' they are refreshed on every call.
+        Konfig_Daten(131) = Ausgang2_2
+        Konfig_Daten(132) = Ausgang3_3
+        Konfig_Daten(133) = Ausgang4_4
+        Konfig_Daten(141) = Ausgang8_Anf_4
+        Konfig_Daten(142) = Ausgang8_Ende_4
+        Konfig_Daten(143) = Ausgang9_Anf_4
+        Konfig_Daten(144) = Ausgang9_Ende_4
+        Konfig_Daten(145) = Ausgang10_Anf_4
+        Konfig_Daten(146) = Ausgang10_Ende_4
+        Konfig_Daten(147) = Ausgang11_Anf_4
+        Konfig_Daten(148) = Ausgang11_Ende_4
+        Konfig_Daten(149) = Ausgang8_11_Eins_Zwei_4
+        Konfig_Daten(150) = G1_G2_Modus
+        Konfig_Daten(151) = Eing_Strom_Einheit_I
+        Konfig_Daten(152) = Primärstrom_L
+        Konfig_Daten(153) = Primärstrom_H
+        Konfig_Daten(154) = Strom_L1_L
+        Konfig_Daten(155) = Strom_L1_H
+        Konfig_Daten(156) = Strom_L2_L
+        Konfig_Daten(157) = Strom_L2_H
+        Konfig_Daten(158) = Strom_L3_L
+        Konfig_Daten(159) = Strom_L3_H
+        Konfig_Daten(160) = Ausgang1
+        Konfig_Daten(161) = Ausgang2
+        Konfig_Daten(162) = Ausgang3
+        Konfig_Daten(163) = Eing_Spg_Messung
+        Konfig_Daten(164) = Primärspg_L
+        Konfig_Daten(165) = Primärspg_H
+        Konfig_Daten(166) = Spannung_L1_L
+        Konfig_Daten(167) = Spannung_L1_H
+        Konfig_Daten(168) = Spannung_L2_L
+        Konfig_Daten(169) = Spannung_L2_H
+        Konfig_Daten(170) = Spannung_L3_L
+        Konfig_Daten(171) = Spannung_L3_H
+        Konfig_Daten(172) = Ausgang4
+        Konfig_Daten(173) = Ausgang5
+        Konfig_Daten(174) = Ausgang6
+        Konfig_Daten(175) = Frequenz_A
+        Konfig_Daten(176) = Frequenz_E
+        Konfig_Daten(177) = Ausgang7
+        Konfig_Daten(178) = Einheit_PQS
+        Konfig_Daten(179) = Beginn_P_L
+        Konfig_Daten(180) = Beginn_P_H
+        Konfig_Daten(181) = Endwert_P_L
+        Konfig_Daten(182) = Endwert_P_H
+        Konfig_Daten(183) = Beginn_Q_L
+        Konfig_Daten(184) = Beginn_Q_H
+        Konfig_Daten(185) = Endwert_Q_L
+        Konfig_Daten(186) = Endwert_Q_H
+        Konfig_Daten(187) = Beginn_S_L
+        Konfig_Daten(188) = Beginn_S_H
+        Konfig_Daten(189) = Endwert_S_L
+        Konfig_Daten(190) = Endwert_S_H
+        Konfig_Daten(191) = Cos_Anf
+        Konfig_Daten(192) = Cos_Ende
+        Konfig_Daten(193) = Ausgang8_Anf
+        Konfig_Daten(194) = Ausgang8_Ende
+        Konfig_Daten(195) = Ausgang9_Anf
+        Konfig_Daten(196) = Ausgang9_Ende
+        Konfig_Daten(197) = Ausgang10_Anf
+        Konfig_Daten(198) = Ausgang10_Ende
+        Konfig_Daten(199) = Ausgang11_Anf
+        Konfig_Daten(200) = Ausgang11_Ende
+        Konfig_Daten(201) = Ausgang8_11_Eins_Zwei
+        Konfig_Daten(202) = G1_Wert
+        Konfig_Daten(203) = G2_Wert
+        ' Indices 139 and 140 are written last and hold the second parts of the KWH and KVARH
+        ' splits.
+        Konfig_Daten(139) = G1_Wert_4
+        Konfig_Daten(140) = G2_Wert_4
 
     End Sub
 
