@@ -57,6 +57,12 @@ Public Class GerätTests
             Fenster = Gelesenes_Multi41()
             Assert.Equal(Scheinleistung, Fenster.ComboBox_Aus1.Text)
             Assert.Equal(18D, Fenster.NumericUpDown_EndMAA10.Value)
+
+            ' Its button asks first, as Form1's does.
+            Fenster.Show()
+            Fenster.ButtonKonfig_Senden.PerformClick()
+            Assert.True(Multi_E_E4_E11_3_0.My.MyProject.Forms.Form2.Visible)
+            Multi_E_E4_E11_3_0.My.MyProject.Forms.Form2.Button_Nein.PerformClick()
         End Using
     End Sub
 
