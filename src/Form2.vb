@@ -11,7 +11,7 @@ Public Class Form2
 
     Public Sub New()
         Text = "Konfiguration senden"
-        ClientSize = New Size(190, 80)
+        ClientSize = New Size(250, 80)
         Controls.AddRange(New Control() {Label1, Button_Ja, Button_Nein})
     End Sub
 
