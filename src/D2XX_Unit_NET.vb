@@ -278,8 +278,8 @@ Partial Public Module D2XX_Unit_NET
     Public Ausgang8_11_Eins_Zwei As Byte = 15
 
     ''' <summary>
-    ''' Sends write_data in one call and reads the reply into read_data. errorbyte is 0 on success
-    ''' and 111 on every failure, including an empty host name, so callers can check one value.
+    ''' Sends write_data in one call and reads the reply until read_data is full. errorbyte is 0 on
+    ''' success and 111 on every failure, including an empty host name, so callers can check one value.
     ''' </summary>
     Public Sub TCP_Connect(ByVal write_data() As Byte, ByRef read_data() As Byte, ByRef errorbyte As Integer)
         Dim Port As Integer = 9760
@@ -308,22 +308,28 @@ Partial Public Module D2XX_Unit_NET
             Try
                 ' Resolves the name and connects before returning, so an unknown host or refused
                 ' connection raises a SocketException and lands in the first handler.
-                Dim clientsocket As New TcpClient(Hostname, Port)
-                Dim networkstream As NetworkStream = clientsocket.GetStream()
+                ' Using closes the socket also when the write or the read throws.
+                Using clientsocket As New TcpClient(Hostname, Port)
+                    Dim networkstream As NetworkStream = clientsocket.GetStream()
 
-                ' The whole command goes out in one call. A null write_data throws inside the Try
-                ' and is reported as a transmission error.
-                networkstream.Write(write_data, 0, write_data.Length)
-                ' Set after the write, so the 5000 ms limit applies only to waiting for the reply.
-                ' When it expires, Read throws an IOException, which the general handler reports.
-                networkstream.ReadTimeout = 5000
-                ' A single Read returns as soon as any data arrives, so it may fill fewer than
-                ' read_data.Length bytes. buildnumber holds that count, and bytes past it keep
-                ' whatever the array held before.
-                buildnumber = networkstream.Read(read_data, 0, read_data.Length)
+                    ' The whole command goes out in one call. A null write_data throws inside the Try
+                    ' and is reported as a transmission error.
+                    networkstream.Write(write_data, 0, write_data.Length)
+                    ' Set after the write, so the 5000 ms limit applies only to waiting for the reply.
+                    ' When it expires, Read throws an IOException, which the general handler reports.
+                    networkstream.ReadTimeout = 5000
+                    ' The reply may come in several pieces: Read runs until read_data is full. A peer
+                    ' that closes first leaves it short, which is reported as a transmission error.
+                    buildnumber = 0
+                    Do While buildnumber < read_data.Length
+                        Dim Anzahl As Integer = networkstream.Read(read_data, buildnumber, read_data.Length - buildnumber)
+                        If Anzahl = 0 Then Throw New IO.EndOfStreamException()
+                        buildnumber += Anzahl
+                    Loop
 
-                networkstream.Close()
-                clientsocket.Close()
+                    networkstream.Close()
+                    clientsocket.Close()
+                End Using
             Catch err As SocketException
                 ' Refused connections and name-resolution failures end here.
                 errorbyte = 111
@@ -353,7 +359,7 @@ Partial Public Module D2XX_Unit_NET
     Public Sub Konfig_Senden(ByVal ProgressBar1 As ProgressBar)
 
         Dim Wert As UInt16 = 0
-        Dim Daten_Array(256) As Byte
+        Dim Daten_Array(1) As Byte    'Antwort des Geräts: seine Summe, zwei Bytes
         Dim Versuch As Integer = 0    'Anzahl der Versuche für die Datenübertragung
 
 

@@ -103,6 +103,42 @@ Public Class GerätTests
         End Using
     End Sub
 
+    ' A device that answers the next request with the first Teil bytes of Antwort, then after
+    ' 100 ms with the rest, and closes; an empty Antwort closes without an answer.
+    Private Sub Gerät_antwortet_in_zwei_Teilen(ByVal Antwort() As Byte, ByVal Teil As Integer)
+        Dim Listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 9760)
+        Listener.Start()
+        Threading.Tasks.Task.Run(
+            Sub()
+                Using Client As Net.Sockets.TcpClient = Listener.AcceptTcpClient()
+                    Listener.Stop()
+                    Client.GetStream().Read(New Byte(0) {}, 0, 1)
+                    Client.GetStream().Write(Antwort, 0, Teil)
+                    Threading.Thread.Sleep(100)
+                    Client.GetStream().Write(Antwort, Teil, Antwort.Length - Teil)
+                End Using
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Antwort_in_Teilen_wird_ganz_gelesen_und_keine_Antwort_gemeldet()
+        Using New Gerät()
+            Gelesenes_Form1()
+        End Using
+        Dim Block() As Byte = CType(Konfig_Daten.Clone(), Byte())
+        Array.Clear(Konfig_Daten, 0, Konfig_Daten.Length)
+
+        Gerät_antwortet_in_zwei_Teilen(Block, 100)
+        Assert.Equal("1234", Gelesenes_Form1().TextBox_Seriennr.Text)
+
+        ' A device that closes without answering leaves the block of the last read in place.
+        Gerät_antwortet_in_zwei_Teilen({}, 0)
+        Dim Fenster As Form1 = Neues_Form1()
+        Fenster.TextBox_Hostname.Text = "127.0.0.1"
+        Assert.Equal({Transferfehler}, Meldungen_Von(AddressOf Fenster.KonfigurationAuslesenToolStripMenuItem.PerformClick))
+        Assert.Equal("", Fenster.TextBox_Seriennr.Text)
+    End Sub
+
     <Fact>
     Public Sub Eingabefehler_wird_gemeldet_und_nicht_gesendet()
         Dim Gerät As New Gerät()
