@@ -283,9 +283,8 @@ Partial Public Module D2XX_Unit_NET
         '------------------------------------------------------------------------------------------------------------------------------
 
         Dim W5 As UInt16
-        ' Locals start at 0 on every call. W1 is reloaded in each section, but W3 is set only in
-        ' the pulse cases 1 to 7 and in the P section. The Q, S and Phi pulse thresholds read W3
-        ' as the P section left it.
+        ' Locals start at 0 on every call. W1 and W3 are reloaded in each section: W3 holds the
+        ' one-sided start counts of that section's output (8 to 11), or 0 when two-sided.
         Dim Anf_Phi As UInt32
         Dim W8 As Single
         Dim W9 As Single
@@ -1233,8 +1232,8 @@ Partial Public Module D2XX_Unit_NET
                 W4 = W4 * 10000 / W1 / 82
             End If
 
-            ' This is the start of output 8 in counts; W3 keeps it for every later pulse
-            ' threshold. AnMAA8 must not be negative here, or CUShort raises OverflowException.
+            ' This is the start of output 8 in counts for the P pulse thresholds. AnMAA8 must not
+            ' be negative here, or CUShort raises OverflowException.
             W3 = CUShort(Form1.NumericUpDown_AnMAA8.Value * 82)
 
             ' W8 is the offset of zero power within the output span, to which 2048 is added below.
@@ -1449,9 +1448,10 @@ Partial Public Module D2XX_Unit_NET
 
         Komma_Q = Form1.ComboBox_EinhVAR.SelectedIndex
 
-        ' The Q section repeats the P steps with VAR values and output 9, and leaves W3 unchanged.
+        ' The Q section repeats the P steps with VAR values and output 9.
         If Form1.RadioButton_A9_eins.Checked = True Then
             W1 = Form1.NumericUpDown_EndMAA9.Value - Form1.NumericUpDown_AnMAA9.Value
+            W3 = CUShort(Form1.NumericUpDown_AnMAA9.Value * 82)
 
             ' Mult_Q first holds the span, rounded by the UInt32 assignment, then the multiplier.
             Mult_Q = (Form1.NumericUpDown_AnVAR.Value * (-1)) + Form1.NumericUpDown_EndVAR.Value
@@ -1476,6 +1476,7 @@ Partial Public Module D2XX_Unit_NET
             Einzelbyte(W2, Anfang_Q_L, Anfang_Q_H)
         Else
 
+            W3 = 0
             W1 = Form1.NumericUpDown_AnMAA9.Value * (-1) + Form1.NumericUpDown_EndMAA9.Value
             Komma_Q = Komma_Q + 8
 
@@ -1508,8 +1509,7 @@ Partial Public Module D2XX_Unit_NET
 
         Dbl_Word(Mult_Q, Multip_Q_B0, Multip_Q_B1, Multip_Q_B2, Multip_Q_B3)
 
-        ' The Q thresholds reuse the P logic. W1 and W2 are the Q values, while W3 still holds the
-        ' value set in the P section.
+        ' The Q thresholds reuse the P logic with the Q values of W1, W2 and W3.
         If Form1.ComboBox_G1.SelectedIndex = 10 Then
 
             W7 = Form1.NumericUpDown_EndVAR.Value * W1 / ((Form1.NumericUpDown_AnVAR.Value * (-1)) + Form1.NumericUpDown_EndVAR.Value) * 82
@@ -1655,9 +1655,10 @@ Partial Public Module D2XX_Unit_NET
 
         Komma_S = Form1.ComboBox_EinhVA.SelectedIndex
 
-        ' The S section repeats the P steps with VA values and output 10, and leaves W3 unchanged.
+        ' The S section repeats the P steps with VA values and output 10.
         If Form1.RadioButton_A10_eins.Checked = True Then
             W1 = Form1.NumericUpDown_EndMAA10.Value - Form1.NumericUpDown_AnMAA10.Value
+            W3 = CUShort(Form1.NumericUpDown_AnMAA10.Value * 82)
 
             Mult_S = (Form1.NumericUpDown_AnVA.Value * (-1)) + Form1.NumericUpDown_EndVA.Value
 
@@ -1681,6 +1682,7 @@ Partial Public Module D2XX_Unit_NET
             Einzelbyte(W2, Anfang_S_L, Anfang_S_H)
         Else
 
+            W3 = 0
             W1 = Form1.NumericUpDown_AnMAA10.Value * (-1) + Form1.NumericUpDown_EndMAA10.Value
             Komma_S = Komma_S + 8
 
@@ -1854,6 +1856,7 @@ Partial Public Module D2XX_Unit_NET
         If Form1.RadioButton_A11_eins.Checked = True Then
             ' The Phi section uses output 11 and the cos limits on both sides of 1.
             W1 = Form1.NumericUpDown_EndMAA11.Value - Form1.NumericUpDown_AnMAA11.Value
+            W3 = CUShort(Form1.NumericUpDown_AnMAA11.Value * 82)
 
             ' The multiplier covers the cos range on both sides of 1, (1 - AnCos) + (1 - EndCos).
             ' Example: 0.5 to 0.5 over span 16 gives 10000000 / 1312, about 7621.95, stored as
@@ -1882,6 +1885,7 @@ Partial Public Module D2XX_Unit_NET
             Einzelbyte(W2, Anfang_PH_L, Anfang_PH_H)
         Else
 
+            W3 = 0
             W1 = Form1.NumericUpDown_AnMAA11.Value * (-1) + Form1.NumericUpDown_EndMAA11.Value
 
             Mult_Phi = (1 - Form1.NumericUpDown_AnCos.Value + 1 - Form1.NumericUpDown_EndCos.Value) * 10000000 / W1 / 82
@@ -1910,7 +1914,7 @@ Partial Public Module D2XX_Unit_NET
         Dbl_Word(Anf_Phi, Anfang_Phi_B0, Anfang_Phi_B1, Anfang_Phi_B2, Anfang_Phi_B3)
 
         ' Index 14 uses the distance from 1 to EndCos, and index 15 counts down by the distance
-        ' from 1 to AnCos. W3 is still the P section value.
+        ' from 1 to AnCos.
         If Form1.ComboBox_G1.SelectedIndex = 14 Then
             W7 = (1 - Form1.NumericUpDown_EndCos.Value) * W1 / (1 - Form1.NumericUpDown_AnCos.Value + 1 - Form1.NumericUpDown_EndCos.Value) * 82
             W7 = CUShort((Form1.NumericUpDown_G1.Value * W7) / 100 + W3 + W2)

@@ -113,4 +113,27 @@ Public Class KodierungTests
         Assert.Equal(Vorher, Einstellungen(Gelesen))
     End Sub
 
+    <Fact>
+    Public Sub Form1_Impulsschwelle_der_Blindleistung_beginnt_am_Anfang_von_Ausgang_9()
+        Dim Fenster As Form1 = Neues_Form1()
+        IO.File.ReadAllBytes(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "konfig.bin")).CopyTo(Konfig_Daten, 0)
+        Datei_Lesen()
+        ' Output 8 one-sided from 0, output 9 one-sided 4 to 20 over 0 var to the end: G1 = 50 % lies
+        ' at 2048 + 4 * 82 + 50 % of 16 * 82 = 3032.
+        Fenster.RadioButton_A8_eins.Checked = True
+        Fenster.NumericUpDown_AnMAA8.Value = 0
+        Fenster.RadioButton_A9_eins.Checked = True
+        Fenster.NumericUpDown_AnMAA9.Value = 4
+        Fenster.NumericUpDown_EndMAA9.Value = 20
+        Fenster.NumericUpDown_AnVAR.Value = 0
+        Fenster.ComboBox_G1.SelectedIndex = 10
+        Fenster.NumericUpDown_G1.Value = 50
+        Fenster.ComboBox_G1Min.SelectedIndex = 0
+
+        Datei_Kennung = 12
+        Assert.Empty(Meldungen_Von(AddressOf Datei_Schreiben))
+
+        Assert.Equal(3032, Konfig_Daten(46) + 256 * Konfig_Daten(47))
+    End Sub
+
 End Class
