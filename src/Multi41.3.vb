@@ -4,6 +4,11 @@ Imports System.Threading.Timer
 
 Partial Public Class Multi41
     Inherits System.Windows.Forms.Form
+
+    ' True while an A9..A11 handler copies its range to the partner output, so the partner's own
+    ' handler copies nothing back: its older value would overwrite the one just entered.
+    Private Partner_Kopieren As Boolean
+
     ''' <summary>
     ''' Handles changes to A9's start value. It shows half the value, keeps A9's end value above the
     ''' start when RadioButton_A9_eins is checked, and then copies A9's start and end values to
@@ -25,99 +30,104 @@ Partial Public Class Multi41
             NumericUpDown_EndMAA9.Minimum = 1
         End If
         'Messung Leiterwiderstand des NEUTRALLEITERS:
-        If RadioButton_L_N.Checked = False Then
+        If RadioButton_L_N.Checked = False And Not Partner_Kopieren Then
+            Partner_Kopieren = True
+            Try
 
-            'Die (Neben)leitung=stromführend und soll enthalten sein!! (Anschluss Rechts)
-            If Aus2 = SpannungL1 Then                               'Wenn a9 L1 Outlet =
-                ' Aus1, Aus3 and Aus4 stand for A8, A10 and A11 here. Because of ElseIf, only the
-                ' first of them on the partner phase gets the copy, in that order.
-                If Aus1 = SpannungL2 Then                           'Kompensation in A8 (L2--a8)
-                    ' Assigning Value throws ArgumentOutOfRangeException when it lies outside that
-                    ' control's Minimum..Maximum. When the value differs, it raises the target's
-                    ' ValueChanged before the next line runs. The start value is copied before the
-                    ' end value.
-                    NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA9.Value
-                ElseIf Aus3 = SpannungL2 Then                       'Kompensation in A10 (L2--a10)
-                    ' A10's own handler runs during this assignment. It can write A10's values
-                    ' back into A9 and can move EndMAA10.Minimum to this start plus one, all
-                    ' before the end value below is assigned.
-                    NumericUpDown_AnMAA10.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA10.Value = NumericUpDown_EndMAA9.Value
-                ElseIf Aus4 = SpannungL2 Then                       'Kompensation in A11 (L2--a11)
-                    NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA9.Value
+                'Die (Neben)leitung=stromführend und soll enthalten sein!! (Anschluss Rechts)
+                If Aus2 = SpannungL1 Then                               'Wenn a9 L1 Outlet =
+                    ' Aus1, Aus3 and Aus4 stand for A8, A10 and A11 here. Because of ElseIf, only the
+                    ' first of them on the partner phase gets the copy, in that order.
+                    If Aus1 = SpannungL2 Then                           'Kompensation in A8 (L2--a8)
+                        ' Assigning Value throws ArgumentOutOfRangeException when it lies outside that
+                        ' control's Minimum..Maximum. When the value differs, it raises the target's
+                        ' ValueChanged before the next line runs. The start value is copied before the
+                        ' end value.
+                        NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA9.Value
+                    ElseIf Aus3 = SpannungL2 Then                       'Kompensation in A10 (L2--a10)
+                        ' A10's own handler runs during this assignment. It can move
+                        ' EndMAA10.Minimum to this start plus one before the end value below is
+                        ' assigned, and copies nothing back into A9.
+                        NumericUpDown_AnMAA10.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA10.Value = NumericUpDown_EndMAA9.Value
+                    ElseIf Aus4 = SpannungL2 Then                       'Kompensation in A11 (L2--a11)
+                        NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA9.Value
+                    End If
                 End If
-            End If
-            ' This block has the same outer test as the one above but looks for an L3 partner.
-            ' Both blocks can fire, so up to two channels may get A9's values from one change.
-            If Aus2 = SpannungL1 Then                               'Wenn a9 L1 Outlet =
-                If Aus1 = SpannungL3 Then                           'Kompensation in A8 (L3--a8)
-                    NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA9.Value
-                ElseIf Aus3 = SpannungL3 Then                       'Kompensation in A10 (L3--a10)
-                    NumericUpDown_AnMAA10.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA10.Value = NumericUpDown_EndMAA9.Value
-                ElseIf Aus4 = SpannungL3 Then                       'Kompensation in A11 (L3--a11)
-                    NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA9.Value
+                ' This block has the same outer test as the one above but looks for an L3 partner.
+                ' Both blocks can fire, so up to two channels may get A9's values from one change.
+                If Aus2 = SpannungL1 Then                               'Wenn a9 L1 Outlet =
+                    If Aus1 = SpannungL3 Then                           'Kompensation in A8 (L3--a8)
+                        NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA9.Value
+                    ElseIf Aus3 = SpannungL3 Then                       'Kompensation in A10 (L3--a10)
+                        NumericUpDown_AnMAA10.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA10.Value = NumericUpDown_EndMAA9.Value
+                    ElseIf Aus4 = SpannungL3 Then                       'Kompensation in A11 (L3--a11)
+                        NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA9.Value
+                    End If
                 End If
-            End If
 
-            ' Same pair of searches for A9 on L2, with the partners on L1 and on L3.
-            If Aus2 = SpannungL2 Then                               'Wenn a9 L2 Outlet =
-                If Aus1 = SpannungL1 Then                           'Kompensation in A8 (L1--a8)
-                    NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA9.Value
-                ElseIf Aus3 = SpannungL1 Then                       'Kompensation in A10 (L1--a10)
-                    NumericUpDown_AnMAA10.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA10.Value = NumericUpDown_EndMAA9.Value
-                ElseIf Aus4 = SpannungL1 Then                       'Kompensation in A11 (L1--a11)
-                    NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA9.Value
+                ' Same pair of searches for A9 on L2, with the partners on L1 and on L3.
+                If Aus2 = SpannungL2 Then                               'Wenn a9 L2 Outlet =
+                    If Aus1 = SpannungL1 Then                           'Kompensation in A8 (L1--a8)
+                        NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA9.Value
+                    ElseIf Aus3 = SpannungL1 Then                       'Kompensation in A10 (L1--a10)
+                        NumericUpDown_AnMAA10.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA10.Value = NumericUpDown_EndMAA9.Value
+                    ElseIf Aus4 = SpannungL1 Then                       'Kompensation in A11 (L1--a11)
+                        NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA9.Value
+                    End If
                 End If
-            End If
-            If Aus2 = SpannungL2 Then                               'Wenn a9 L2 Outlet =
-                If Aus1 = SpannungL3 Then                           'Kompensation in A8 (L3--a8)
-                    NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA9.Value
-                ElseIf Aus3 = SpannungL3 Then                       'Kompensation in A10 (L3--a10)
-                    NumericUpDown_AnMAA10.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA10.Value = NumericUpDown_EndMAA9.Value
-                ElseIf Aus4 = SpannungL3 Then                       'Kompensation in A11 (L3--a11)
-                    NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA9.Value
+                If Aus2 = SpannungL2 Then                               'Wenn a9 L2 Outlet =
+                    If Aus1 = SpannungL3 Then                           'Kompensation in A8 (L3--a8)
+                        NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA9.Value
+                    ElseIf Aus3 = SpannungL3 Then                       'Kompensation in A10 (L3--a10)
+                        NumericUpDown_AnMAA10.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA10.Value = NumericUpDown_EndMAA9.Value
+                    ElseIf Aus4 = SpannungL3 Then                       'Kompensation in A11 (L3--a11)
+                        NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA9.Value
+                    End If
                 End If
-            End If
 
-            ' Same pair of searches for A9 on L3, with the partners on L1 and on L2. If Aus2
-            ' equals none of SpannungL1..L3, nothing is copied at all.
-            If Aus2 = SpannungL3 Then                               'Wenn a9 L3 Outlet =
-                If Aus1 = SpannungL1 Then                           'Kompensation in A8 (L1--a8)
-                    NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA9.Value
-                ElseIf Aus3 = SpannungL1 Then                       'Kompensation in A10 (L1--a10)
-                    NumericUpDown_AnMAA10.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA10.Value = NumericUpDown_EndMAA9.Value
-                ElseIf Aus4 = SpannungL1 Then                       'Kompensation in A11 (L1--a11)
-                    NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA9.Value
+                ' Same pair of searches for A9 on L3, with the partners on L1 and on L2. If Aus2
+                ' equals none of SpannungL1..L3, nothing is copied at all.
+                If Aus2 = SpannungL3 Then                               'Wenn a9 L3 Outlet =
+                    If Aus1 = SpannungL1 Then                           'Kompensation in A8 (L1--a8)
+                        NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA9.Value
+                    ElseIf Aus3 = SpannungL1 Then                       'Kompensation in A10 (L1--a10)
+                        NumericUpDown_AnMAA10.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA10.Value = NumericUpDown_EndMAA9.Value
+                    ElseIf Aus4 = SpannungL1 Then                       'Kompensation in A11 (L1--a11)
+                        NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA9.Value
+                    End If
                 End If
-            End If
-            If Aus2 = SpannungL3 Then                               'Wenn a9 L3 Outlet =
-                If Aus1 = SpannungL2 Then                           'Kompensation in A8 (L2--a8)
-                    NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA9.Value
-                ElseIf Aus3 = SpannungL2 Then                       'Kompensation in A10 (L2--a10)
-                    NumericUpDown_AnMAA10.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA10.Value = NumericUpDown_EndMAA9.Value
-                ElseIf Aus4 = SpannungL2 Then                       'Kompensation in A11 (L2--a11)
-                    NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA9.Value
+                If Aus2 = SpannungL3 Then                               'Wenn a9 L3 Outlet =
+                    If Aus1 = SpannungL2 Then                           'Kompensation in A8 (L2--a8)
+                        NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA9.Value
+                    ElseIf Aus3 = SpannungL2 Then                       'Kompensation in A10 (L2--a10)
+                        NumericUpDown_AnMAA10.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA10.Value = NumericUpDown_EndMAA9.Value
+                    ElseIf Aus4 = SpannungL2 Then                       'Kompensation in A11 (L2--a11)
+                        NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA9.Value
+                    End If
                 End If
-            End If
 
-            '...end Neutralleiter
+                '...end Neutralleiter
+            Finally
+                Partner_Kopieren = False
+            End Try
         End If
     End Sub
 
@@ -131,88 +141,93 @@ Partial Public Class Multi41
         ' Half of the end value: 21 shows as 10.5.
         TextBox_EndVoltA9.Text = NumericUpDown_EndMAA9.Value / 2  'Angezeigter Strom der Stromquelle a9
         'Messung Leiterwiderstand des NEUTRALLEITERS:
-        If RadioButton_L_N.Checked = False Then
+        If RadioButton_L_N.Checked = False And Not Partner_Kopieren Then
+            Partner_Kopieren = True
+            Try
 
-            'Die (Neben)leitung=stromführend und soll enthalten sein!! (Anschluss Rechts)
-            If Aus2 = SpannungL1 Then                               'Wenn a9 L1 Outlet =
-                ' Copying the start value here raises the partner's start handler when the value
-                ' differs. For A10 that handler can set EndMAA10.Minimum before the end value on
-                ' the next line arrives.
-                If Aus1 = SpannungL2 Then                           'Kompensation in A8 (L2--a8)
-                    NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA9.Value
-                ElseIf Aus3 = SpannungL2 Then                       'Kompensation in A10 (L2--a10)
-                    NumericUpDown_AnMAA10.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA10.Value = NumericUpDown_EndMAA9.Value
-                ElseIf Aus4 = SpannungL2 Then                       'Kompensation in A11 (L2--a11)
-                    NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA9.Value
+                'Die (Neben)leitung=stromführend und soll enthalten sein!! (Anschluss Rechts)
+                If Aus2 = SpannungL1 Then                               'Wenn a9 L1 Outlet =
+                    ' Copying the start value here raises the partner's start handler when the value
+                    ' differs. For A10 that handler can set EndMAA10.Minimum before the end value on
+                    ' the next line arrives.
+                    If Aus1 = SpannungL2 Then                           'Kompensation in A8 (L2--a8)
+                        NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA9.Value
+                    ElseIf Aus3 = SpannungL2 Then                       'Kompensation in A10 (L2--a10)
+                        NumericUpDown_AnMAA10.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA10.Value = NumericUpDown_EndMAA9.Value
+                    ElseIf Aus4 = SpannungL2 Then                       'Kompensation in A11 (L2--a11)
+                        NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA9.Value
+                    End If
                 End If
-            End If
-            If Aus2 = SpannungL1 Then                               'Wenn a9 L1 Outlet =
-                If Aus1 = SpannungL3 Then                           'Kompensation in A8 (L3--a8)
-                    NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA9.Value
-                ElseIf Aus3 = SpannungL3 Then                       'Kompensation in A10 (L3--a10)
-                    NumericUpDown_AnMAA10.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA10.Value = NumericUpDown_EndMAA9.Value
-                ElseIf Aus4 = SpannungL3 Then                       'Kompensation in A11 (L3--a11)
-                    NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA9.Value
+                If Aus2 = SpannungL1 Then                               'Wenn a9 L1 Outlet =
+                    If Aus1 = SpannungL3 Then                           'Kompensation in A8 (L3--a8)
+                        NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA9.Value
+                    ElseIf Aus3 = SpannungL3 Then                       'Kompensation in A10 (L3--a10)
+                        NumericUpDown_AnMAA10.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA10.Value = NumericUpDown_EndMAA9.Value
+                    ElseIf Aus4 = SpannungL3 Then                       'Kompensation in A11 (L3--a11)
+                        NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA9.Value
+                    End If
                 End If
-            End If
 
-            If Aus2 = SpannungL2 Then                               'Wenn a9 L2 Outlet =
-                If Aus1 = SpannungL1 Then                           'Kompensation in A8 (L1--a8)
-                    NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA9.Value
-                ElseIf Aus3 = SpannungL1 Then                       'Kompensation in A10 (L1--a10)
-                    NumericUpDown_AnMAA10.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA10.Value = NumericUpDown_EndMAA9.Value
-                ElseIf Aus4 = SpannungL1 Then                       'Kompensation in A11 (L1--a11)
-                    NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA9.Value
+                If Aus2 = SpannungL2 Then                               'Wenn a9 L2 Outlet =
+                    If Aus1 = SpannungL1 Then                           'Kompensation in A8 (L1--a8)
+                        NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA9.Value
+                    ElseIf Aus3 = SpannungL1 Then                       'Kompensation in A10 (L1--a10)
+                        NumericUpDown_AnMAA10.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA10.Value = NumericUpDown_EndMAA9.Value
+                    ElseIf Aus4 = SpannungL1 Then                       'Kompensation in A11 (L1--a11)
+                        NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA9.Value
+                    End If
                 End If
-            End If
-            If Aus2 = SpannungL2 Then                               'Wenn a9 L2 Outlet =
-                If Aus1 = SpannungL3 Then                           'Kompensation in A8 (L3--a8)
-                    NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA9.Value
-                ElseIf Aus3 = SpannungL3 Then                       'Kompensation in A10 (L3--a10)
-                    NumericUpDown_AnMAA10.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA10.Value = NumericUpDown_EndMAA9.Value
-                ElseIf Aus4 = SpannungL3 Then                       'Kompensation in A11 (L3--a11)
-                    NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA9.Value
+                If Aus2 = SpannungL2 Then                               'Wenn a9 L2 Outlet =
+                    If Aus1 = SpannungL3 Then                           'Kompensation in A8 (L3--a8)
+                        NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA9.Value
+                    ElseIf Aus3 = SpannungL3 Then                       'Kompensation in A10 (L3--a10)
+                        NumericUpDown_AnMAA10.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA10.Value = NumericUpDown_EndMAA9.Value
+                    ElseIf Aus4 = SpannungL3 Then                       'Kompensation in A11 (L3--a11)
+                        NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA9.Value
+                    End If
                 End If
-            End If
 
-            If Aus2 = SpannungL3 Then                               'Wenn a9 L3 Outlet =
-                If Aus1 = SpannungL1 Then                           'Kompensation in A8 (L1--a8)
-                    NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA9.Value
-                ElseIf Aus3 = SpannungL1 Then                       'Kompensation in A10 (L1--a10)
-                    NumericUpDown_AnMAA10.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA10.Value = NumericUpDown_EndMAA9.Value
-                ElseIf Aus4 = SpannungL1 Then                       'Kompensation in A11 (L1--a11)
-                    NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA9.Value
+                If Aus2 = SpannungL3 Then                               'Wenn a9 L3 Outlet =
+                    If Aus1 = SpannungL1 Then                           'Kompensation in A8 (L1--a8)
+                        NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA9.Value
+                    ElseIf Aus3 = SpannungL1 Then                       'Kompensation in A10 (L1--a10)
+                        NumericUpDown_AnMAA10.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA10.Value = NumericUpDown_EndMAA9.Value
+                    ElseIf Aus4 = SpannungL1 Then                       'Kompensation in A11 (L1--a11)
+                        NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA9.Value
+                    End If
                 End If
-            End If
-            If Aus2 = SpannungL3 Then                               'Wenn a9 L3 Outlet =
-                If Aus1 = SpannungL2 Then                           'Kompensation in A8 (L2--a8)
-                    NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA9.Value
-                ElseIf Aus3 = SpannungL2 Then                       'Kompensation in A10 (L2--a10)
-                    NumericUpDown_AnMAA10.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA10.Value = NumericUpDown_EndMAA9.Value
-                ElseIf Aus4 = SpannungL2 Then                       'Kompensation in A11 (L2--a11)
-                    NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA9.Value
-                    NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA9.Value
+                If Aus2 = SpannungL3 Then                               'Wenn a9 L3 Outlet =
+                    If Aus1 = SpannungL2 Then                           'Kompensation in A8 (L2--a8)
+                        NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA9.Value
+                    ElseIf Aus3 = SpannungL2 Then                       'Kompensation in A10 (L2--a10)
+                        NumericUpDown_AnMAA10.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA10.Value = NumericUpDown_EndMAA9.Value
+                    ElseIf Aus4 = SpannungL2 Then                       'Kompensation in A11 (L2--a11)
+                        NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA9.Value
+                        NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA9.Value
+                    End If
                 End If
-            End If
 
-            '...end Neutralleiter
+                '...end Neutralleiter
+            Finally
+                Partner_Kopieren = False
+            End Try
         End If
     End Sub
 
@@ -232,91 +247,96 @@ Partial Public Class Multi41
             NumericUpDown_EndMAA10.Minimum = 1
         End If
         'Messung Leiterwiderstand des NEUTRALLEITERS:
-        If RadioButton_L_N.Checked = False Then
+        If RadioButton_L_N.Checked = False And Not Partner_Kopieren Then
+            Partner_Kopieren = True
+            Try
 
-            'Die (Neben)leitung=stromführend und soll enthalten sein!! (Anschluss Rechts)
-            If Aus3 = SpannungL1 Then                               'Wenn a10 L1 Outlet =
-                ' For A10 the partners are searched in the order A9, A8, A11. Only the first one
-                ' on the partner phase is updated.
-                If Aus2 = SpannungL2 Then                           'Kompensation in A9 (L2--a9)
-                    NumericUpDown_AnMAA9.Value = NumericUpDown_AnMAA10.Value
-                    NumericUpDown_EndMAA9.Value = NumericUpDown_EndMAA10.Value
-                ElseIf Aus1 = SpannungL2 Then                       'Kompensation in A8 (L2--a8)
-                    NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA10.Value
-                    NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA10.Value
-                ElseIf Aus4 = SpannungL2 Then                       'Kompensation in A11 (L2--a11)
-                    NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA10.Value
-                    NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA10.Value
+                'Die (Neben)leitung=stromführend und soll enthalten sein!! (Anschluss Rechts)
+                If Aus3 = SpannungL1 Then                               'Wenn a10 L1 Outlet =
+                    ' For A10 the partners are searched in the order A9, A8, A11. Only the first one
+                    ' on the partner phase is updated.
+                    If Aus2 = SpannungL2 Then                           'Kompensation in A9 (L2--a9)
+                        NumericUpDown_AnMAA9.Value = NumericUpDown_AnMAA10.Value
+                        NumericUpDown_EndMAA9.Value = NumericUpDown_EndMAA10.Value
+                    ElseIf Aus1 = SpannungL2 Then                       'Kompensation in A8 (L2--a8)
+                        NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA10.Value
+                        NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA10.Value
+                    ElseIf Aus4 = SpannungL2 Then                       'Kompensation in A11 (L2--a11)
+                        NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA10.Value
+                        NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA10.Value
+                    End If
                 End If
-            End If
-            ' Second search for a10 on L1, now for an L3 partner. It can update a second channel
-            ' in addition to the one above.
-            If Aus3 = SpannungL1 Then                               'Wenn a10 L1 Outlet =
-                If Aus2 = SpannungL3 Then                           'Kompensation in A9 (L3--a9)
-                    NumericUpDown_AnMAA9.Value = NumericUpDown_AnMAA10.Value
-                    NumericUpDown_EndMAA9.Value = NumericUpDown_EndMAA10.Value
-                ElseIf Aus1 = SpannungL3 Then                       'Kompensation in A8 (L3--a8)
-                    NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA10.Value
-                    NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA10.Value
-                ElseIf Aus4 = SpannungL3 Then                       'Kompensation in A11 (L3--a11)
-                    NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA10.Value
-                    NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA10.Value
+                ' Second search for a10 on L1, now for an L3 partner. It can update a second channel
+                ' in addition to the one above.
+                If Aus3 = SpannungL1 Then                               'Wenn a10 L1 Outlet =
+                    If Aus2 = SpannungL3 Then                           'Kompensation in A9 (L3--a9)
+                        NumericUpDown_AnMAA9.Value = NumericUpDown_AnMAA10.Value
+                        NumericUpDown_EndMAA9.Value = NumericUpDown_EndMAA10.Value
+                    ElseIf Aus1 = SpannungL3 Then                       'Kompensation in A8 (L3--a8)
+                        NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA10.Value
+                        NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA10.Value
+                    ElseIf Aus4 = SpannungL3 Then                       'Kompensation in A11 (L3--a11)
+                        NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA10.Value
+                        NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA10.Value
+                    End If
                 End If
-            End If
 
-            ' Same pair of searches for a10 on L2, with partners on L1 and on L3.
-            If Aus3 = SpannungL2 Then                               'Wenn a10 L2 Outlet =
-                If Aus2 = SpannungL1 Then                           'Kompensation in A9 (L1--a9)
-                    NumericUpDown_AnMAA9.Value = NumericUpDown_AnMAA10.Value
-                    NumericUpDown_EndMAA9.Value = NumericUpDown_EndMAA10.Value
-                ElseIf Aus1 = SpannungL1 Then                       'Kompensation in A8 (L1--a8)
-                    NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA10.Value
-                    NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA10.Value
-                ElseIf Aus4 = SpannungL1 Then                       'Kompensation in A11 (L1--a11)
-                    NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA10.Value
-                    NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA10.Value
+                ' Same pair of searches for a10 on L2, with partners on L1 and on L3.
+                If Aus3 = SpannungL2 Then                               'Wenn a10 L2 Outlet =
+                    If Aus2 = SpannungL1 Then                           'Kompensation in A9 (L1--a9)
+                        NumericUpDown_AnMAA9.Value = NumericUpDown_AnMAA10.Value
+                        NumericUpDown_EndMAA9.Value = NumericUpDown_EndMAA10.Value
+                    ElseIf Aus1 = SpannungL1 Then                       'Kompensation in A8 (L1--a8)
+                        NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA10.Value
+                        NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA10.Value
+                    ElseIf Aus4 = SpannungL1 Then                       'Kompensation in A11 (L1--a11)
+                        NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA10.Value
+                        NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA10.Value
+                    End If
                 End If
-            End If
-            If Aus3 = SpannungL2 Then                               'Wenn a10 L2 Outlet =
-                If Aus2 = SpannungL3 Then                           'Kompensation in A9 (L3--a9)
-                    NumericUpDown_AnMAA9.Value = NumericUpDown_AnMAA10.Value
-                    NumericUpDown_EndMAA9.Value = NumericUpDown_EndMAA10.Value
-                ElseIf Aus1 = SpannungL3 Then                       'Kompensation in A8 (L3--a8)
-                    NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA10.Value
-                    NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA10.Value
-                ElseIf Aus4 = SpannungL3 Then                       'Kompensation in A11 (L3--a11)
-                    NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA10.Value
-                    NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA10.Value
+                If Aus3 = SpannungL2 Then                               'Wenn a10 L2 Outlet =
+                    If Aus2 = SpannungL3 Then                           'Kompensation in A9 (L3--a9)
+                        NumericUpDown_AnMAA9.Value = NumericUpDown_AnMAA10.Value
+                        NumericUpDown_EndMAA9.Value = NumericUpDown_EndMAA10.Value
+                    ElseIf Aus1 = SpannungL3 Then                       'Kompensation in A8 (L3--a8)
+                        NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA10.Value
+                        NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA10.Value
+                    ElseIf Aus4 = SpannungL3 Then                       'Kompensation in A11 (L3--a11)
+                        NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA10.Value
+                        NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA10.Value
+                    End If
                 End If
-            End If
 
-            ' Same pair of searches for a10 on L3, with partners on L1 and on L2.
-            If Aus3 = SpannungL3 Then                               'Wenn a10 L3 Outlet =
-                If Aus2 = SpannungL1 Then                           'Kompensation in A9 (L1--a9)
-                    NumericUpDown_AnMAA9.Value = NumericUpDown_AnMAA10.Value
-                    NumericUpDown_EndMAA9.Value = NumericUpDown_EndMAA10.Value
-                ElseIf Aus1 = SpannungL1 Then                       'Kompensation in A8 (L1--a8)
-                    NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA10.Value
-                    NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA10.Value
-                ElseIf Aus4 = SpannungL1 Then                       'Kompensation in A11 (L1--a11)
-                    NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA10.Value
-                    NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA10.Value
+                ' Same pair of searches for a10 on L3, with partners on L1 and on L2.
+                If Aus3 = SpannungL3 Then                               'Wenn a10 L3 Outlet =
+                    If Aus2 = SpannungL1 Then                           'Kompensation in A9 (L1--a9)
+                        NumericUpDown_AnMAA9.Value = NumericUpDown_AnMAA10.Value
+                        NumericUpDown_EndMAA9.Value = NumericUpDown_EndMAA10.Value
+                    ElseIf Aus1 = SpannungL1 Then                       'Kompensation in A8 (L1--a8)
+                        NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA10.Value
+                        NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA10.Value
+                    ElseIf Aus4 = SpannungL1 Then                       'Kompensation in A11 (L1--a11)
+                        NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA10.Value
+                        NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA10.Value
+                    End If
                 End If
-            End If
-            If Aus3 = SpannungL3 Then                               'Wenn a10 L3 Outlet =
-                If Aus2 = SpannungL2 Then                           'Kompensation in A9 (L2--a9)
-                    NumericUpDown_AnMAA9.Value = NumericUpDown_AnMAA10.Value
-                    NumericUpDown_EndMAA9.Value = NumericUpDown_EndMAA10.Value
-                ElseIf Aus1 = SpannungL2 Then                       'Kompensation in A8 (L2--a8)
-                    NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA10.Value
-                    NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA10.Value
-                ElseIf Aus4 = SpannungL2 Then                       'Kompensation in A11 (L2--a11)
-                    NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA10.Value
-                    NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA10.Value
+                If Aus3 = SpannungL3 Then                               'Wenn a10 L3 Outlet =
+                    If Aus2 = SpannungL2 Then                           'Kompensation in A9 (L2--a9)
+                        NumericUpDown_AnMAA9.Value = NumericUpDown_AnMAA10.Value
+                        NumericUpDown_EndMAA9.Value = NumericUpDown_EndMAA10.Value
+                    ElseIf Aus1 = SpannungL2 Then                       'Kompensation in A8 (L2--a8)
+                        NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA10.Value
+                        NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA10.Value
+                    ElseIf Aus4 = SpannungL2 Then                       'Kompensation in A11 (L2--a11)
+                        NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA10.Value
+                        NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA10.Value
+                    End If
                 End If
-            End If
 
-            '...end Neutralleiter
+                '...end Neutralleiter
+            Finally
+                Partner_Kopieren = False
+            End Try
         End If
     End Sub
 

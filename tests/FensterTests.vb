@@ -120,6 +120,23 @@ Public Class FensterTests
         Fenster.RadioButton_A11_zwei.Checked = True
         Fenster.NumericUpDown_AnMAA11.Value = -4
         Assert.Equal(1D, Fenster.NumericUpDown_EndMAA11.Minimum)
+
+        ' Outputs that a send has just paired (Datei_Schreiben_4 takes Aus1..Aus4 from the lists)
+        ' still differ: the partner takes the value just entered and keeps nothing of its own.
+        Fenster.RadioButton_L_L.Checked = True
+        Aus2 = Leistungsfaktor
+        Fenster.NumericUpDown_EndMAA9.Value = 16
+        Fenster.NumericUpDown_EndMAA10.Value = 12
+        Fenster.RadioButton_A11_eins.Checked = True
+        Fenster.NumericUpDown_AnMAA11.Value = 3
+        Aus2 = SpannungL1
+        Fenster.NumericUpDown_AnMAA9.Value = 2
+        Assert.Equal({2D, 16D, 2D, 16D}, {Fenster.NumericUpDown_AnMAA9.Value, Fenster.NumericUpDown_EndMAA9.Value, Fenster.NumericUpDown_AnMAA10.Value, Fenster.NumericUpDown_EndMAA10.Value})
+        Aus2 = Leistungsfaktor
+        Aus3 = SpannungL1
+        Aus4 = SpannungL2
+        Fenster.NumericUpDown_EndMAA10.Value = 14
+        Assert.Equal({2D, 14D, 2D, 14D}, {Fenster.NumericUpDown_AnMAA10.Value, Fenster.NumericUpDown_EndMAA10.Value, Fenster.NumericUpDown_AnMAA11.Value, Fenster.NumericUpDown_EndMAA11.Value})
     End Sub
 
     <Fact>
