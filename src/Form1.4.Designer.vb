@@ -958,7 +958,7 @@ Partial Class Form1
         '
         'HelpProvider1
         '
-        Me.HelpProvider1.HelpNamespace = "H:\MultiPr1.0\Multi1.0\bin\Debug\Hilfe_Multi.htm"
+        Me.HelpProvider1.HelpNamespace = IO.Path.Combine(Application.StartupPath, "Hilfe_Multi.htm")
         '
         'DateiToolStripMenuItem
         '

@@ -419,7 +419,7 @@ Partial Class Form1
         '
         'SaveFileDialog1
         '
-        Me.SaveFileDialog1.Filter = "Konfigurationsdateien (*.mcg)|*.mcg"""
+        Me.SaveFileDialog1.Filter = "Konfigurationsdateien (*.mcg)|*.mcg"
         '
         'Leistung
         '

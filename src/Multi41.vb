@@ -477,7 +477,7 @@ Partial Public Class Multi41
         '
         'SaveFileDialog1
         '
-        Me.SaveFileDialog1.Filter = "Konfigurationsdateien (*.cfg)|*.cfg"""
+        Me.SaveFileDialog1.Filter = "Konfigurationsdateien (*.cfg)|*.cfg"
         '
         'Leistung
         '
@@ -3137,7 +3137,7 @@ Partial Public Class Multi41
         '
         'HelpProvider1
         '
-        Me.HelpProvider1.HelpNamespace = "H:\MultiPr1.0\Multi1.0\bin\Debug\Hilfe_Multi.htm"
+        Me.HelpProvider1.HelpNamespace = IO.Path.Combine(Application.StartupPath, "Hilfe_Multi.htm")
         '
         'ProgressBar1
         '
