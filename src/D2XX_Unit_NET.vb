@@ -283,7 +283,7 @@ Partial Public Module D2XX_Unit_NET
     ''' </summary>
     Public Sub TCP_Connect(ByVal write_data() As Byte, ByRef read_data() As Byte, ByRef errorbyte As Integer)
         Dim Port As Integer = 9760
-        Dim buildnumber As Integer
+        Dim bytesread As Integer
         ' Reset first, because the caller's variable is passed ByRef and may still hold 111 from
         ' an earlier failed call.
         errorbyte = 0
@@ -320,11 +320,11 @@ Partial Public Module D2XX_Unit_NET
                     networkstream.ReadTimeout = 5000
                     ' The reply may come in several pieces: Read runs until read_data is full. A peer
                     ' that closes first leaves it short, which is reported as a transmission error.
-                    buildnumber = 0
-                    Do While buildnumber < read_data.Length
-                        Dim Anzahl As Integer = networkstream.Read(read_data, buildnumber, read_data.Length - buildnumber)
+                    bytesread = 0
+                    Do While bytesread < read_data.Length
+                        Dim Anzahl As Integer = networkstream.Read(read_data, bytesread, read_data.Length - bytesread)
                         If Anzahl = 0 Then Throw New IO.EndOfStreamException()
-                        buildnumber += Anzahl
+                        bytesread += Anzahl
                     Loop
 
                     networkstream.Close()
@@ -385,7 +385,7 @@ SendenVersuch:
 
 
         Dim Empfangsdaten As Integer
-        Dim Anzahl_Rückgabewert As Integer = 0
+        Dim Fehlerbyte As Integer = 0
 
         ' Bytes 204 to 215 are cleared so the sum sent always covers zeros there. On reading, 204 to
         ' 211 hold the serial number and 212 to 213 the checksum.
@@ -401,11 +401,11 @@ SendenVersuch:
         Konfig_Daten(213) = 0
         Konfig_Daten(214) = 0
         Konfig_Daten(215) = 0
-        TCP_Connect(Konfig_Daten, Daten_Array, Anzahl_Rückgabewert)
+        TCP_Connect(Konfig_Daten, Daten_Array, Fehlerbyte)
 
         ' A value above zero ends the command before the progress bar is shown, so nothing needs
         ' resetting.
-        If Anzahl_Rückgabewert > 0 Then
+        If Fehlerbyte > 0 Then
             Exit Sub
         End If
 
@@ -496,7 +496,7 @@ SendenVersuch:
 
         Dim Seriennr As String = ""
         Dim SeriennrArray(8) As Byte
-        Dim Anzahl_Rückgabewert As Integer
+        Dim Fehlerbyte As Integer
         Dim Empfangsdaten As Integer
         Dim Kal_counter As String = ""
         Dim Datenanforderung(0) As Byte
@@ -509,12 +509,12 @@ SendenVersuch:
         TextBox_NächstKal.Clear()
 
 
-        Anzahl_Rückgabewert = 0
+        Fehlerbyte = 0
         Wert = 0
 
-        TCP_Connect(Datenanforderung, Konfig_Daten, Anzahl_Rückgabewert)
+        TCP_Connect(Datenanforderung, Konfig_Daten, Fehlerbyte)
 
-        If Anzahl_Rückgabewert > 0 Then
+        If Fehlerbyte > 0 Then
             Exit Sub
         End If
 
